@@ -2,46 +2,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''ShowIconForURLFields control.
-    '''</summary>
-    Protected WithEvents ShowIconForURLFields As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''AllowDocuments control.
-    '''</summary>
-    Protected WithEvents AllowDocuments As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''HidePrivAccountPasswords control.
-    '''</summary>
-    Protected WithEvents HidePrivAccountPasswords As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''RestrictPrivAccountPerms control.
-    '''</summary>
-    Protected WithEvents RestrictPrivAccountPerms As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''PurgeDiscoveryHistory control.
-    '''</summary>
-    Protected WithEvents PurgeDiscoveryHistory As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''AllowedDocumentTypes control.
-    '''</summary>
-    Protected WithEvents AllowedDocumentTypes As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''DisableGuidedTour control.
-    '''</summary>
-    Protected WithEvents DisableGuidedTour As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''HideEmailsInPermalinks control.
-    '''</summary>
-    Protected WithEvents HideEmailsInPermalinks As Global.System.Web.UI.WebControls.RadioButtonList
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlShowIconForURLFields() As Global.System.Web.UI.WebControls.RadioButtonList
         Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList
@@ -483,5 +443,29 @@ Partial Public Class admin_systemsettings_default_aspx
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 166784, 45, True})
         Return __ctrl
     End Function
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control698() As Global.System.Web.UI.WebControls.ListItem
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+        __ctrl.Value = "True"
+        __ctrl.Text = "Icon Hyperlink"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control699() As Global.System.Web.UI.WebControls.ListItem
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+        __ctrl.Value = "False"
+        __ctrl.Text = "Text Hyperlink"
+        Return __ctrl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control697(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
+        __ctrl.Add(Me.__BuildControl__control698())
+        __ctrl.Add(Me.__BuildControl__control699())
+    End Sub
+
 End Class
 End Namespace

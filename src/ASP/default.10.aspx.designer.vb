@@ -2,21 +2,6 @@ Namespace ASP
     Partial Public Class admin_systemsettings_default_aspx
         Inherits Global.admin_systemsettings_default
 
-        '''<summary>
-        '''AutoPopManualUserID control.
-        '''</summary>
-        Protected WithEvents AutoPopManualUserID As Global.System.Web.UI.WebControls.RadioButtonList
-
-        '''<summary>
-        '''ShowDomainsLoginScreens control.
-        '''</summary>
-        Protected WithEvents ShowDomainsLoginScreens As Global.System.Web.UI.WebControls.RadioButtonList
-
-        '''<summary>
-        '''TwoStepADAuthentication control.
-        '''</summary>
-        Protected WithEvents TwoStepADAuthentication As Global.System.Web.UI.WebControls.RadioButtonList
-
         <Global.System.Diagnostics.DebuggerNonUserCode>
         Private Function __BuildControl__control296() As Global.Telerik.Web.UI.RadComboBoxItem
             Dim item As New Global.Telerik.Web.UI.RadComboBoxItem()

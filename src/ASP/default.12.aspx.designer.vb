@@ -6,61 +6,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''SAMLIDPTargetURL control.
-    '''</summary>
-    Protected WithEvents SAMLIDPTargetURL As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''SAMLIDPIssuerURL control.
-    '''</summary>
-    Protected WithEvents SAMLIDPIssuerURL As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''SAMLAudienceRestriction control.
-    '''</summary>
-    Protected WithEvents SAMLAudienceRestriction As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''HASAMLCertificate control.
-    '''</summary>
-    Protected WithEvents HASAMLCertificate As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''HASAMLIDPTargetURL control.
-    '''</summary>
-    Protected WithEvents HASAMLIDPTargetURL As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''HASAMLIDPIssuerURL control.
-    '''</summary>
-    Protected WithEvents HASAMLIDPIssuerURL As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''HASAMLAudienceRestriction control.
-    '''</summary>
-    Protected WithEvents HASAMLAudienceRestriction As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''MobileSAMLCertificate control.
-    '''</summary>
-    Protected WithEvents MobileSAMLCertificate As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''MobileSAMLIDPTargetURL control.
-    '''</summary>
-    Protected WithEvents MobileSAMLIDPTargetURL As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''MobileSAMLIDPIssuerURL control.
-    '''</summary>
-    Protected WithEvents MobileSAMLIDPIssuerURL As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''MobileSAMLAudienceRestriction control.
-    '''</summary>
-    Protected WithEvents MobileSAMLAudienceRestriction As Global.System.Web.UI.WebControls.TextBox
-
     <DebuggerNonUserCode>
     Private Function __BuildControl__control393() As RadComboBoxItem
         Dim item As New RadComboBoxItem()

@@ -7,41 +7,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''DuoAPIHostName control.
-    '''</summary>
-    Protected WithEvents DuoAPIHostName As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''DuoUsernameReadOnly control.
-    '''</summary>
-    Protected WithEvents DuoUsernameReadOnly As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''SafeNetUsernameAutoPop control.
-    '''</summary>
-    Protected WithEvents SafeNetUsernameAutoPop As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''SafeNetUsernameReadOnly control.
-    '''</summary>
-    Protected WithEvents SafeNetUsernameReadOnly As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''TempPinCodeLength control.
-    '''</summary>
-    Protected WithEvents TempPinCodeLength As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''TempPinCodeExpires control.
-    '''</summary>
-    Protected WithEvents TempPinCodeExpires As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''ScramblePadMinPinLength control.
-    '''</summary>
-    Protected WithEvents ScramblePadMinPinLength As Global.System.Web.UI.WebControls.TextBox
-
     <DebuggerNonUserCode>
     Private Function __BuildControlDuoAPIHostName() As TextBox
         Dim result As TextBox

@@ -8,69 +8,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''ShowManageFolderPermissions control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ShowManageFolderPermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''AllowPermissionProp control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AllowPermissionProp As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''CreateFParentAccess control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents CreateFParentAccess As Global.System.Web.UI.WebControls.CheckBoxList
-
-    '''<summary>
-    '''FolderModifyDelete control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents FolderModifyDelete As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''FolderModifyEdit control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents FolderModifyEdit As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''HACheckForImages control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents HACheckForImages As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''VirtualMachineType control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents VirtualMachineType As Global.System.Web.UI.WebControls.RadioButtonList
-
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control600() As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                    <div style=""padding: 10px;"">" & vbCrLf & "                    <br />" & vbCrLf & "                        Please select options for Folders in Passwordstate as appropriate." & vbCrLf & "                        <br /><br />" & vbCrLf & vbCrLf & "                        <strong>Allow Permissions on Folders to be managed manually (by default, permissions on nested Password Lists are propagated upwards to upper level Folders):</strong><br />" & vbCrLf & "                        ")

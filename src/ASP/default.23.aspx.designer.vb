@@ -433,5 +433,420 @@ Partial Public Class admin_systemsettings_default_aspx
         Return item
     End Function
 
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control660() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & vbCrLf & vbCrLf & "                    <strong>Force the use of an SSL Certificate (HTTPS) - the Web Tier will redirect to HTTPS, and the API will return a 403 Forbidden message if HTTPS is not used - your HTTPS binding in IIS must be on Port 443 for this feature to work:</strong><br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 156614, 330, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control662() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "Yes"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control663() As ListItem
+        Dim item As New ListItem()
+        item.Value = "False"
+        item.Text = "No"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control661(ByVal items As ListItemCollection)
+        items.Add(__BuildControl__control662())
+        items.Add(__BuildControl__control663())
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlForceSSL() As RadioButtonList
+        Dim list As New RadioButtonList()
+        ForceSSL = list
+        list.ApplyStyleSheetSkin(Me)
+        list.ID = "ForceSSL"
+        list.RepeatDirection = RepeatDirection.Horizontal
+        __BuildControl__control661(list.Items)
+        Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 156944, 265, False})
+        Return list
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control664() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                    <br />" & vbCrLf & vbCrLf & "                    <strong>Show Auditing data in the Recent Activity Grid to users with the following permissions:</strong>&nbsp;" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 157209, 186, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control666() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "List Administrator"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control667() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "Modify"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control668() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "View"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control669() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "Guest"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control670() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "Security Administrator"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control665(ByVal items As ListItemCollection)
+        items.Add(__BuildControl__control666())
+        items.Add(__BuildControl__control667())
+        items.Add(__BuildControl__control668())
+        items.Add(__BuildControl__control669())
+        items.Add(__BuildControl__control670())
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlShowRecentActivityGridTo() As CheckBoxList
+        Dim list As New CheckBoxList()
+        ShowRecentActivityGridTo = list
+        list.ApplyStyleSheetSkin(Me)
+        list.ID = "ShowRecentActivityGridTo"
+        list.RepeatDirection = RepeatDirection.Horizontal
+        __BuildControl__control665(list.Items)
+        Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 157395, 528, False})
+        Return list
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control671() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                    <br />" & vbCrLf & vbCrLf & "                    <strong>When expanding/collapsing nodes in the Passwords Navigation Tree, show a loading animation icon when the count of nodes in the tree is greater than :</strong>&nbsp;<br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 157923, 254, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlNodeAnimationCount() As TextBox
+        Dim box As New TextBox()
+        NodeAnimationCount = box
+        box.ApplyStyleSheetSkin(Me)
+        box.ID = "NodeAnimationCount"
+        box.MaxLength = 100
+        box.Width = New Unit(130.0R, UnitType.Pixel)
+        box.Text = "0"
+        Me.__PageInspector_SetTraceData(New Object() {box, Nothing, 158177, 105, False})
+        Return box
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control672() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & "                                           " & vbCrLf & "                    <br /><br />" & vbCrLf & vbCrLf & "                    <strong>When generating a password based on a Password Generator Policy, perform the following number of retries to ensure the password meets the strength of the selected Password Strength Policy:</strong>&nbsp;(the last password generated will be used if the retry count below is reached)<br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 158282, 420, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlPasswordGenComplianceRetries() As TextBox
+        Dim box As New TextBox()
+        PasswordGenComplianceRetries = box
+        box.ApplyStyleSheetSkin(Me)
+        box.ID = "PasswordGenComplianceRetries"
+        box.MaxLength = 100
+        box.Width = New Unit(130.0R, UnitType.Pixel)
+        box.Text = "50"
+        Me.__PageInspector_SetTraceData(New Object() {box, Nothing, 158702, 116, False})
+        Return box
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control673() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & "                                           " & vbCrLf & "                    <br /><br />" & vbCrLf & vbCrLf & "                    <strong>Limit the size of scheduled HTML email reports to (large HTML reports can cause performance issues when viewing, and CSV attached reports are recommended instead):</strong><br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 158818, 311, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control675() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "256 KB"
+        item.Value = "256"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159322, 68, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control676() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "512 KB"
+        item.Value = "512"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159420, 68, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control677() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "768 KB"
+        item.Value = "768"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159518, 68, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control678() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "1.0 MB"
+        item.Value = "1024"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159616, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control679() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "1.5 MB"
+        item.Value = "1536"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159715, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control680() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "2.0 MB"
+        item.Value = "2048"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159814, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control681() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "2.5 MB"
+        item.Value = "2560"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 159913, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control682() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "3.0 MB"
+        item.Value = "3072"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 160012, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control683() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "3.5 MB"
+        item.Value = "3548"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 160111, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control684() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "4.0 MB"
+        item.Value = "4096"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 160210, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control685() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "4.5 MB"
+        item.Value = "4608"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 160309, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control686() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "5.0 MB"
+        item.Value = "5120"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 160408, 69, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control674(ByVal items As RadComboBoxItemCollection)
+        items.Add(__BuildControl__control675())
+        items.Add(__BuildControl__control676())
+        items.Add(__BuildControl__control677())
+        items.Add(__BuildControl__control678())
+        items.Add(__BuildControl__control679())
+        items.Add(__BuildControl__control680())
+        items.Add(__BuildControl__control681())
+        items.Add(__BuildControl__control682())
+        items.Add(__BuildControl__control683())
+        items.Add(__BuildControl__control684())
+        items.Add(__BuildControl__control685())
+        items.Add(__BuildControl__control686())
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlMaxReportSize() As RadComboBox
+        Dim combo As New RadComboBox()
+        MaxReportSize = combo
+        combo.ApplyStyleSheetSkin(Me)
+        combo.ID = "MaxReportSize"
+        combo.Skin = "Metro"
+        combo.Width = New Unit(225.0R, UnitType.Pixel)
+        DirectCast(combo, IAttributeAccessor).SetAttribute("style", "padding-top: 10px;")
+        __BuildControl__control674(combo.Items)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 159129, 1444, False})
+        Return combo
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control687() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />                                          " & vbCrLf & vbCrLf & "                    <strong>Use regular expressions when matching 'Bad Passwords':</strong>&nbsp;")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 160573, 179, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlImage1() As System.Web.UI.WebControls.Image
+        Dim image As New System.Web.UI.WebControls.Image()
+        Image1 = image
+        image.ApplyStyleSheetSkin(Me)
+        image.ID = "Image1"
+        image.ImageUrl = "~/images/comment.png"
+        image.ImageAlign = ImageAlign.AbsMiddle
+        image.ToolTip = "For example, Password01 would be a bad password as the word 'password' is deemed to be bad"
+        Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 160752, 196, False})
+        Return image
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control688() As LiteralControl
+        Dim literal As New LiteralControl("<br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 160948, 28, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control690() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "Yes"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control691() As ListItem
+        Dim item As New ListItem()
+        item.Value = "False"
+        item.Text = "No"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control689(ByVal items As ListItemCollection)
+        items.Add(__BuildControl__control690())
+        items.Add(__BuildControl__control691())
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUseRegExMatchingBadPasswords() As RadioButtonList
+        Dim list As New RadioButtonList()
+        UseRegExMatchingBadPasswords = list
+        list.ApplyStyleSheetSkin(Me)
+        list.ID = "UseRegExMatchingBadPasswords"
+        list.RepeatDirection = RepeatDirection.Horizontal
+        __BuildControl__control689(list.Items)
+        Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 160976, 285, False})
+        Return list
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control692() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & vbCrLf & vbCrLf & "                    <strong>In the Passwords Navigation Tree, sort alphabetically by:</strong>&nbsp;<br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 161261, 168, True})
+        Return literal
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control694() As ListItem
+        Dim item As New ListItem()
+        item.Value = "True"
+        item.Text = "Folders first, then Password Lists"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control695() As ListItem
+        Dim item As New ListItem()
+        item.Value = "False"
+        item.Text = "Regardless of Folder/Password List node type"
+        Return item
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControl__control693(ByVal items As ListItemCollection)
+        items.Add(__BuildControl__control694())
+        items.Add(__BuildControl__control695())
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlSortNavTree() As RadioButtonList
+        Dim list As New RadioButtonList()
+        SortNavTree = list
+        list.ApplyStyleSheetSkin(Me)
+        list.ID = "SortNavTree"
+        list.RepeatDirection = RepeatDirection.Horizontal
+        __BuildControl__control693(list.Items)
+        Me.__PageInspector_SetTraceData(New Object() {list, Nothing, 161429, 341, False})
+        Return list
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control696() As LiteralControl
+        Dim literal As New LiteralControl(vbCrLf & vbCrLf & "                    <br /><br />" & vbCrLf & "                                                                           " & vbCrLf & "                    <strong>When displaying URL columns in grids, display the URL value as a:</strong><br />" & vbCrLf & "                    ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 161770, 245, True})
+        Return literal
+    End Function
+
 End Class
 End Namespace

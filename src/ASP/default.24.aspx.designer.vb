@@ -6,42 +6,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''MobileTimeout control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents MobileTimeout As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''MobileBrutForceAttempts control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents MobileBrutForceAttempts As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''ExportPrivatePasswordLists control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ExportPrivatePasswordLists As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''ExportSharedPasswordLists control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents ExportSharedPasswordLists As Global.System.Web.UI.WebControls.RadioButtonList
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control744(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
         Dim item1 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control745()

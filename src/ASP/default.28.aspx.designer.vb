@@ -4,18 +4,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    Protected WithEvents CreatePLParentAccess As Global.System.Web.UI.WebControls.CheckBoxList
-
-    Protected WithEvents ModifyPermission As Global.System.Web.UI.WebControls.CheckBoxList
-
-    Protected WithEvents PLModifyDelete As Global.System.Web.UI.WebControls.RadioButtonList
-
-    Protected WithEvents EmptyRecycleAdmin As Global.System.Web.UI.WebControls.RadioButtonList
-
-    Protected WithEvents PreventSecAdminPLPermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
-    Protected WithEvents AddCreatorToTemplatePermissions As Global.System.Web.UI.WebControls.RadioButtonList
-
     <DebuggerNonUserCode>
     Private Sub __BuildControl__control797(ByVal __ctrl As RadComboBoxItemCollection)
         Dim item1 As RadComboBoxItem = Me.__BuildControl__control798()
@@ -605,5 +593,411 @@ Partial Public Class admin_systemsettings_default_aspx
         item.Text = "Yes"
         Return item
     End Function
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control798() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Use Web Server Default Code Page"
+        item.Value = "0"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175103, 92, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control799() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Arabic (864)"
+        item.Value = "IBM864"
+        item.ToolTip = "CodePage = IBM864"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175263, 105, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control800() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Arabic (ASMO 708)"
+        item.Value = "ASMO-708"
+        item.ToolTip = "CodePage = ASMO-708"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175402, 114, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control801() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Arabic (DOS)"
+        item.Value = "DOS-720"
+        item.ToolTip = "CodePage = DOS-720"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175550, 107, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control802() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Arabic (ISO)"
+        item.Value = "iso-8859-6"
+        item.ToolTip = "CodePage = iso-8859-6"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175691, 113, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control803() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Arabic (Mac)"
+        item.Value = "x-mac-arabic"
+        item.ToolTip = "CodePage = x-mac-arabic"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175838, 117, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control804() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Arabic (Windows)"
+        item.Value = "windows-1256"
+        item.ToolTip = "CodePage = windows-1256"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 175989, 121, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control805() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Baltic (DOS)"
+        item.Value = "ibm775"
+        item.ToolTip = "CodePage = ibm775"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 176150, 105, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control806() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Baltic (ISO)"
+        item.Value = "iso-8859-4"
+        item.ToolTip = "CodePage = iso-8859-4"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 176289, 113, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control807() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Baltic (Windows)"
+        item.Value = "windows-1257"
+        item.ToolTip = "CodePage = windows-1257"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 176436, 121, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control808() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Central European (DOS)"
+        item.Value = "ibm852"
+        item.ToolTip = "CodePage = ibm852"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 176597, 115, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control809() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Central European (ISO)"
+        item.Value = "iso-8859-2"
+        item.ToolTip = "CodePage = iso-8859-2"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 176746, 123, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control810() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Central European (Mac)"
+        item.Value = "x-mac-ce"
+        item.ToolTip = "CodePage = x-mac-ce"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 176903, 119, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control811() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Central European (Windows)"
+        item.Value = "windows-1250"
+        item.ToolTip = "CodePage = windows-1250"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 177056, 131, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control812() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (EUC)"
+        item.Value = "EUC-CN"
+        item.ToolTip = "CodePage = EUC-CN"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 177227, 117, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control813() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (GB18030)"
+        item.Value = "GB18030"
+        item.ToolTip = "CodePage = GB18030"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 177378, 123, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control814() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (GB2312)"
+        item.Value = "gb2312"
+        item.ToolTip = "CodePage = gb2312"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 177535, 120, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control815() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (GB2312-80)"
+        item.Value = "x-cp20936"
+        item.ToolTip = "CodePage = x-cp20936"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 177689, 129, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control816() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (HZ)"
+        item.Value = "hz-gb-2312"
+        item.ToolTip = "CodePage = hz-gb-2312"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 177852, 124, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control817() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (ISO-2022)"
+        item.Value = "x-cp50227"
+        item.ToolTip = "CodePage = x-cp50227"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 178010, 128, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control818() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Simplified (Mac)"
+        item.Value = "x-mac-chinesesimp"
+        item.ToolTip = "CodePage = x-mac-chinesesimp"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 178172, 139, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control819() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Traditional (Big5)"
+        item.Value = "big5"
+        item.ToolTip = "CodePage = big5"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 178351, 115, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control820() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Traditional (CNS)"
+        item.Value = "x-Chinese-CNS"
+        item.ToolTip = "CodePage = x-Chinese-CNS"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 178500, 132, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control821() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Traditional (Eten)"
+        item.Value = "x-Chinese-Eten"
+        item.ToolTip = "CodePage = x-Chinese-Eten"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 178666, 135, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control822() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Chinese Traditional (Mac)"
+        item.Value = "x-mac-chinesetrad"
+        item.ToolTip = "CodePage = x-mac-chinesetrad"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 178835, 140, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control823() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Croatian (Mac)"
+        item.Value = "x-mac-croatian"
+        item.ToolTip = "CodePage = x-mac-croatian"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179015, 123, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control824() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Cyrillic (DOS)"
+        item.Value = "cp866"
+        item.ToolTip = "CodePage = cp866"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179178, 105, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control825() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Cyrillic (ISO)"
+        item.Value = "iso-8859-5"
+        item.ToolTip = "CodePage = iso-8859-5"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179317, 115, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control826() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Cyrillic (KOI8-R)"
+        item.Value = "koi8-r"
+        item.ToolTip = "CodePage = koi8-r"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179466, 110, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control827() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Cyrillic (KOI8-U)"
+        item.Value = "koi8-u"
+        item.ToolTip = "CodePage = koi8-u"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179610, 110, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control828() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Cyrillic (Mac)"
+        item.Value = "x-mac-cyrillic"
+        item.ToolTip = "CodePage = x-mac-cyrillic"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179754, 123, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control829() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Cyrillic (Windows)"
+        item.Value = "windows-1251"
+        item.ToolTip = "CodePage = windows-1251"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 179911, 123, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control830() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Estonian (ISO)"
+        item.Value = "iso-8859-13"
+        item.ToolTip = "CodePage = iso-8859-13"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 180074, 117, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control831() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Europa"
+        item.Value = "x-Europa"
+        item.ToolTip = "CodePage = x-Europa"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 180231, 103, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control832() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "French Canadian (DOS)"
+        item.Value = "IBM863"
+        item.ToolTip = "CodePage = IBM863"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 180374, 114, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control833() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "German (IA5)"
+        item.Value = "x-IA5-German"
+        item.ToolTip = "CodePage = x-IA5-German"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 180522, 117, False})
+        Return item
+    End Function
+
+    <DebuggerNonUserCode>
+    Private Function __BuildControl__control834() As RadComboBoxItem
+        Dim item As New RadComboBoxItem()
+        item.ApplyStyleSheetSkin(Me)
+        item.Text = "Greek (DOS)"
+        item.Value = "ibm737"
+        item.ToolTip = "CodePage = ibm737"
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 180673, 104, False})
+        Return item
+    End Function
+
 End Class
 End Namespace

@@ -463,5 +463,12 @@ Partial Public Class admin_systemsettings_default_aspx
         ctrl.Text = "Yes"
         Return ctrl
     End Function
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control796() As Global.System.Web.UI.LiteralControl
+        Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                        <br /><br />" & vbCrLf & vbCrLf & "                        <strong>Select which Code Page to use when Importing or Exporting data:</strong>&nbsp;" & vbCrLf & "                        <br />" & vbCrLf & "                        ")
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 175341, 212, True})
+        Return literal
+    End Function
+
 End Class
 End Namespace

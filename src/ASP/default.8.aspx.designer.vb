@@ -2,22 +2,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    Protected WithEvents Label3 As Global.System.Web.UI.WebControls.Label
-
-    Protected WithEvents PasswordGeneratorAPIKey As Global.System.Web.UI.WebControls.TextBox
-
-    Protected WithEvents GenerateNewPGKeyButton As Global.System.Web.UI.WebControls.LinkButton
-
-    Protected WithEvents Label5 As Global.System.Web.UI.WebControls.Label
-
-    Protected WithEvents ReportingAPIKey As Global.System.Web.UI.WebControls.TextBox
-
-    Protected WithEvents GenerateNewReportingAPIKeyButton As Global.System.Web.UI.WebControls.LinkButton
-
-    Protected WithEvents AuditArchiveActiveRows As Global.System.Web.UI.WebControls.TextBox
-
-    Protected WithEvents AuditArchiveAPI As Global.System.Web.UI.WebControls.RadioButtonList
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control237() As System.Web.UI.LiteralControl
 

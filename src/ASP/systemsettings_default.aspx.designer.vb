@@ -10,26 +10,6 @@ Namespace ASP
 Partial Public Class admin_systemsettings_default_aspx
     Inherits Global.admin_systemsettings_default
 
-    '''<summary>
-    '''galleriesPanel control.
-    '''</summary>
-    Protected WithEvents galleriesPanel As Global.System.Web.UI.WebControls.Panel
-
-    '''<summary>
-    '''TrackingCodePosition control.
-    '''</summary>
-    Protected WithEvents TrackingCodePosition As Global.System.Web.UI.WebControls.RadioButtonList
-
-    '''<summary>
-    '''editor control.
-    '''</summary>
-    Protected WithEvents editor As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    '''<summary>
-    '''UsageTrackingDIV control.
-    '''</summary>
-    Protected WithEvents UsageTrackingDIV As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control1199() As RadComboBoxItem
         Dim item As New RadComboBoxItem()
