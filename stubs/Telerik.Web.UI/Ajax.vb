@@ -38,8 +38,8 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             RegisterClientHelpers()
-            Page.ClientScript.RegisterStartupScript(GetType(RadAjaxManager), ClientID, "window.__telerik[" & JsString(ClientID) & "] = { ajaxRequest: function (argument) { " &
-                                                    Page.ClientScript.GetPostBackEventReference(Me, "") .Replace("''", "argument") & "; } };", True)
+            Page.ClientScript.RegisterStartupScript(GetType(RadAjaxManager), ClientID, "telerikRegister(" & JsString(ClientID) & ", { ajaxRequest: function (argument) { " &
+                                                    Page.ClientScript.GetPostBackEventReference(Me, "").Replace("''", "argument") & "; } });", True)
         End Sub
 
         Protected Overrides Sub Render(writer As HtmlTextWriter)

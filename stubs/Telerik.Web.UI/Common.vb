@@ -24,10 +24,15 @@ Namespace Telerik.Web.UI
             Return "'" & If(text, "").Replace("\", "\\").Replace("'", "\'").Replace(vbCr, "\r").Replace(vbLf, "\n") & "'"
         End Function
 
-        ' $find returns the client objects that the controls register; an ajax request posts the page back.
+        ' $find returns the client objects that the controls register (through Sys.Application where the script manager
+        ' loaded it); the client events call the page's handlers by name.
         Friend Const ClientHelpers As String =
             "window.__telerik = window.__telerik || {};" & vbCrLf &
             "if (!window.$find) { window.$find = function (id) { return window.__telerik[id] || null; }; }" & vbCrLf &
+            "function telerikRegister(id, component) {" & vbCrLf &
+            "  component.get_id = function () { return id; }; window.__telerik[id] = component;" & vbCrLf &
+            "  if (window.Sys && Sys.Application) { Sys.Application.addComponent(component); }" & vbCrLf &
+            "}" & vbCrLf &
             "function telerikSelectTab(stripId, index, multiPageId) {" & vbCrLf &
             "  document.getElementById(stripId + '_state').value = index;" & vbCrLf &
             "  var links = document.getElementById(stripId).getElementsByTagName('a');" & vbCrLf &
@@ -41,7 +46,7 @@ Namespace Telerik.Web.UI
             "function telerikUploadChanged(input, selected, uploaded) {" & vbCrLf &
             "  var name = input.value.replace(/^.*[\\\/]/, '');" & vbCrLf &
             "  var args = { get_fileName: function () { return name; }, set_cancel: function () { } };" & vbCrLf &
-            "  telerikCall(selected, input, args); if (name) { telerikCall(uploaded, input, args); }" & vbCrLf &
+            "  telerikCall(selected, input, args); if (input.value) { telerikCall(uploaded, input, args); }" & vbCrLf &
             "}" & vbCrLf
     End Class
 
