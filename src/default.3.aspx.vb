@@ -63,7 +63,7 @@ Partial Class admin_systemsettings_default
                 RadAjaxManager1.Alert("Please ensure your DUO API Settings are specified correctly on the Authentication Options tab before continuing.")
             End If
         End If
-        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and RADIUS Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "RADIUS Authenticationn" Then
+        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and RADIUS Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "RADIUS Authentication" Then
             If RADIUSServerIP.Text = "" Then
                 CurrentlyOkayToProceed = False
                 RadAjaxManager1.Alert("Please ensure your RADIUS Settings are specified correctly on the Authentication Options tab before continuing.")

@@ -27,13 +27,13 @@ Partial Class admin_systemsettings_default
         ' Blank input falls back to 4, both in the stored value and in the text box.
         Dim intPasswordStrength As Integer = 4
 
-        ' CInt throws on non-numeric text and rounds halves to even, so "4.5" becomes 4 and "5.5"
-        ' becomes 6. Writing the converted value back shows the user the number that was actually
-        ' stored.
-        If ScramblePadMinPinLength.Text <> "" Then
+        ' Only whole numbers are converted: other text is left as it is for ValidateScrambleDetails to
+        ' report, as CInt would throw on it. Writing the converted value back shows the user the number
+        ' that was actually stored.
+        If IsNumeric(ScramblePadMinPinLength.Text) Then
             intPasswordStrength = CInt(ScramblePadMinPinLength.Text)
             ScramblePadMinPinLength.Text = CInt(ScramblePadMinPinLength.Text)
-        Else
+        ElseIf ScramblePadMinPinLength.Text = "" Then
             intPasswordStrength = 4
             ScramblePadMinPinLength.Text = 4
         End If

@@ -106,7 +106,7 @@ Public Class PageSession
     End Function
 
     Public Function Alerts() As List(Of String)
-        Return Regex.Matches(Html, "window\.alert\('((?:[^'\\]|\\.)*)'\)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
+        Return Regex.Matches(Html, "window\.alert\('((?:[^'\\]|\\.)*)'\)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value.Replace("\'", "'")).ToList()
     End Function
 
 End Class
