@@ -243,13 +243,9 @@ Namespace Telerik.Web.UI
             writer.RenderBeginTag(HtmlTextWriterTag.Select)
             For Each item In Items
                 If Not item.Visible Then Continue For
-                writer.AddAttribute(HtmlTextWriterAttribute.Value, item.Value)
-                If item.Selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
-                If Not item.Enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
-                If item.ToolTip <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Title, item.ToolTip)
-                writer.RenderBeginTag(HtmlTextWriterTag.Option)
-                writer.WriteEncodedText(item.Text)
-                writer.RenderEndTag()
+                writer.Write("<option value=""" & HttpUtility.HtmlAttributeEncode(item.Value) & """" & If(item.Selected, " selected=""selected""", "") &
+                             If(item.Enabled, "", " disabled=""disabled""") & If(item.ToolTip <> "", " title=""" & HttpUtility.HtmlAttributeEncode(item.ToolTip) & """", "") & ">" &
+                             HttpUtility.HtmlEncode(item.Text) & "</option>")
             Next
             writer.RenderEndTag()
         End Sub

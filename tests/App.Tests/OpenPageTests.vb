@@ -1,4 +1,4 @@
-''' <summary>Job 1: opening the page as a security administrator fills every tab from the database.</summary>
+''' <summary>Jobs 1, 17, 19 and 20: what the page shows when it opens.</summary>
 Public Class OpenPageTests
 
     Public Sub New()
@@ -36,6 +36,61 @@ Public Class OpenPageTests
 
         Assert.Equal(302, CInt(page.Response.StatusCode))
         Assert.Equal("/error/nonsecurityadmin.aspx", page.Response.Headers.Location.OriginalString)
+    End Sub
+
+    <Fact>
+    Public Sub FormsBasedSignInRelabelsTheAuthenticationOptions()
+        TestDatabase.Execute("UPDATE systemsettings SET ""FormsBasedAuthentication"" = 'True'")
+
+        Dim page = PageSession.Admin()
+
+        Assert.Equal("Only Forms Based Authentication", page.Document.QuerySelector("#AuthenticationOption option[value='0']").TextContent)
+        Assert.Equal("Forms and Duo Authentication", page.Document.QuerySelector("#DeniedIPAuthOption option[value='14']").TextContent)
+        Assert.Null(page.Document.QuerySelector("#AuthenticationOption option[value='13']"))
+        Assert.NotNull(page.Document.QuerySelector("#MobileAuthenticationOption option[value='19']"))
+        Assert.DoesNotContain(page.Document.QuerySelectorAll("#RadTabStrip1 a"), Function(tab) tab.TextContent = "Active Directory Options")
+        ' The relabelled items keep their texts through a postback.
+        page.Post("GenerateNewSelfDestructKeyButton")
+        Assert.Equal("Only Forms Based Authentication", page.Document.QuerySelector("#AuthenticationOption option[value='0']").TextContent)
+    End Sub
+
+    <Fact>
+    Public Sub AnonymousAccessLeavesOnlyTheManualOptions()
+        TestDatabase.Execute("UPDATE systemsettings SET ""ADAnonymousEnabled"" = 'True', ""SystemWideAuthenticationOption"" = '0'")
+
+        Dim page = PageSession.Admin()
+
+        Dim passthrough = page.Document.QuerySelector("#AuthenticationOption option[value='0']")
+        Assert.NotNull(passthrough.GetAttribute("disabled"))
+        Assert.StartsWith("Anonymous Authentication for the site in IIS needs to be disabled", passthrough.GetAttribute("title"))
+        Assert.Null(page.Document.QuerySelector("#AuthenticationOption option[value='13']").GetAttribute("disabled"))
+        Assert.Equal("1", page.Value("AuthenticationOption"))
+        Assert.Null(page.Document.QuerySelector("#MobileAuthenticationOption option[value='19']"))
+    End Sub
+
+    <Fact>
+    Public Sub TheSelectedTabParameterOpensTheSelfDestructTab()
+        Dim page As New PageSession("admin", "admin123")
+        page.Open("?SelectedTab=SelfDestruct")
+
+        Assert.Equal("Self Destruct Messages", page.Document.QuerySelector("#RadTabStrip1 a.rtsSelected").TextContent)
+        Assert.Contains("display:block", page.Document.GetElementById("SelfDestructPageView").GetAttribute("style").Replace(" ", ""))
+        Assert.Contains("display:none", page.Document.GetElementById("ActiveDirectoryOptionsPage").GetAttribute("style").Replace(" ", ""))
+    End Sub
+
+    <Fact>
+    Public Sub APassiveNodeCannotSave()
+        TestDatabase.Execute("UPDATE systemsettings SET ""PassiveNode"" = 'True'")
+
+        Dim page = PageSession.Admin()
+
+        For Each button In {"SaveButton", "SaveCloseButton"}
+            Dim link = page.Document.GetElementById(button)
+            Assert.Contains("stLink2_Disabled", link.GetAttribute("class"))
+            Assert.Null(link.GetAttribute("href"))
+        Next
+        Assert.NotNull(page.Document.GetElementById("AsyncUpload1").GetAttribute("disabled"))
+        Assert.NotNull(page.Document.GetElementById("RestoreLogoButton").GetAttribute("disabled"))
     End Sub
 
 End Class
