@@ -39,7 +39,7 @@ PGPASSWORD=systemsettings psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U systemsetti
   -f src/Database/schema.sql -f src/Database/seed.sql >/dev/null
 
 # The stand-ins: the SMTP server prints each message it receives; the self-destruct site stores what it receives.
-PYTHONUNBUFFERED=1 nohup python3 -m aiosmtpd -n -l "127.0.0.1:$SMTP_PORT" >"$RUN/smtp.log" 2>&1 &
+PYTHONUNBUFFERED=1 nohup /usr/bin/python3 -m aiosmtpd -n -l "127.0.0.1:$SMTP_PORT" >"$RUN/smtp.log" 2>&1 &
 echo $! >"$RUN/smtp.pid"
 nohup mono stubs/SelfDestructSite/bin/Release/net48/SelfDestructSite.exe "http://127.0.0.1:$SELFDESTRUCT_PORT/selfdestruct/" \
   "$RUN/selfdestruct-received.json" >"$RUN/selfdestruct.log" 2>&1 &
