@@ -38,7 +38,7 @@ Namespace Telerik.Web.UI
             "  var links = document.getElementById(stripId).getElementsByTagName('a');" & vbCrLf &
             "  for (var i = 0; i < links.length; i++) { links[i].className = links[i].getAttribute('data-index') == index ? 'rtsLink rtsSelected' : 'rtsLink'; }" & vbCrLf &
             "  var mp = document.getElementById(multiPageId);" & vbCrLf &
-            "  if (mp) { document.getElementById(multiPageId + '_state').value = index;" & vbCrLf &
+            "  if (mp) {" & vbCrLf &
             "    for (var c = mp.firstChild, n = 0; c; c = c.nextSibling) { if ((' ' + c.className + ' ').indexOf(' rmpView ') >= 0) { c.style.display = n == index ? 'block' : 'none'; n++; } } }" & vbCrLf &
             "  return false;" & vbCrLf &
             "}" & vbCrLf &

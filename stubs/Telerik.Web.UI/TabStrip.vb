@@ -1,5 +1,5 @@
-' Stand-in for Telerik's RadTabStrip, RadMultiPage and RadPageView: tab i shows page view i; both controls post
-' the selected index back in a hidden field, so the selection survives postbacks.
+' Stand-in for Telerik's RadTabStrip, RadMultiPage and RadPageView: tab i shows page view i; the tab strip posts the
+' selected index back in a hidden field, and selects the same page view, so the selection survives postbacks.
 Imports System.Collections.Specialized
 
 Namespace Telerik.Web.UI
@@ -85,9 +85,18 @@ Namespace Telerik.Web.UI
             RegisterClientHelpers()
         End Sub
 
+        Private ReadOnly Property MultiPage As RadMultiPage
+            Get
+                Return If(String.IsNullOrEmpty(MultiPageID), Nothing, TryCast(NamingContainer.FindControl(MultiPageID), RadMultiPage))
+            End Get
+        End Property
+
         Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
             Dim index As Integer
-            If Integer.TryParse(postCollection(UniqueID), index) Then SelectedIndex = index
+            If Integer.TryParse(postCollection(UniqueID), index) Then
+                SelectedIndex = index
+                If MultiPage IsNot Nothing Then MultiPage.SelectedIndex = index
+            End If
             Return False
         End Function
 
@@ -95,8 +104,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Protected Overrides Sub Render(writer As HtmlTextWriter)
-            Dim multiPage = If(String.IsNullOrEmpty(MultiPageID), Nothing, NamingContainer.FindControl(MultiPageID))
-            Dim multiPageClientID = If(multiPage Is Nothing, "", multiPage.ClientID)
+            Dim multiPageClientID = If(MultiPage Is Nothing, "", MultiPage.ClientID)
             writer.Write("<div id=""" & ClientID & """ class=""RadTabStrip""><input type=""hidden"" id=""" & ClientID & "_state"" name=""" & UniqueID & """ value=""" & SelectedIndex & """ /><ul class=""rtsUL"">")
             For i = 0 To Tabs.Count - 1
                 If Not Tabs(i).Visible Then Continue For
@@ -134,7 +142,6 @@ Namespace Telerik.Web.UI
 
     Public Class RadMultiPage
         Inherits WebControl
-        Implements IPostBackDataHandler
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Div)
@@ -159,19 +166,7 @@ Namespace Telerik.Web.UI
             Return PageViews.FirstOrDefault(Function(view) view.ID = id)
         End Function
 
-        Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Dim index As Integer
-            If Integer.TryParse(postCollection(UniqueID), index) Then SelectedIndex = index
-            Return False
-        End Function
 
-        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
-        End Sub
-
-        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
-            writer.Write("<input type=""hidden"" id=""" & ClientID & "_state"" name=""" & UniqueID & """ value=""" & SelectedIndex & """ />")
-            MyBase.RenderContents(writer)
-        End Sub
     End Class
 
 End Namespace

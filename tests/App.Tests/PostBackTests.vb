@@ -71,7 +71,7 @@ Public Class PostBackTests
         Dim locales = Options(page, "LocaleComboBox").Length
         Assert.True(locales > 10)
 
-        page.Post("GenerateNewSelfDestructKeyButton", New Dictionary(Of String, String) From {{"RadTabStrip1", "17"}, {"RadMultiPage1", "17"}, {"LocaleComboBox", "de-DE"}})
+        page.Post("GenerateNewSelfDestructKeyButton", New Dictionary(Of String, String) From {{"RadTabStrip1", "17"}, {"LocaleComboBox", "de-DE"}})
 
         Assert.Contains("rtsSelected", page.Document.QuerySelector("#RadTabStrip1 a[data-index='17']").GetAttribute("class"))
         Assert.Contains("display:block", page.Document.GetElementById("SelfDestructPageView").GetAttribute("style").Replace(" ", ""))
