@@ -227,7 +227,8 @@ Namespace Telerik.Web.UI
             AddAttributesToRender(writer)
             If CheckBoxes Then
                 writer.RenderBeginTag(HtmlTextWriterTag.Div)
-                writer.Write("<input type=""hidden"" name=""" & UniqueID & """ value="""" />")
+                ' The hidden field tells a post with no box ticked from a post of a disabled list.
+                If Enabled Then writer.Write("<input type=""hidden"" name=""" & UniqueID & """ value="""" />")
                 For i = 0 To Items.Count - 1
                     Dim item = Items(i)
                     If Not item.Visible Then Continue For

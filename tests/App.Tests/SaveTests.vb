@@ -21,12 +21,14 @@ Public Class SaveTests
 
         page.Post("SaveButton", Changes("InactivityTimeout", "33", "CodePage", "koi8-r", "ForceSSL", "True", "RADIUSServerIP", "192.0.2.20",
                                         "APIAllowedIPRanges", "10.1.1.1" & vbCrLf & "10.1.1.2", "SelfDestructDefaultPassphrase", "secret phrase",
-                                        "ScramblePadMinPinLength", "6", "ShowRecentActivityGridTo$3", "True"))
+                                        "ScramblePadMinPinLength", "6", "ShowRecentActivityGridTo$3", "True",
+                                        "HideAuthenticationOptions$3", "on", "HideAuthenticationOptions$5", "on"))
 
         Assert.Contains("SystemSettingsSaved('False');", page.Html)
         Assert.Equal("33", TestDatabase.Setting("InactivityTimeout"))
         Assert.Equal("10.1.1.1" & vbCr & "," & "10.1.1.2", TestDatabase.Setting("APIAllowedIPRanges"))
         Assert.Equal("True:True:True:True:True", TestDatabase.Setting("ShowRecentActivityGridTo"))
+        Assert.Equal("3:5", TestDatabase.Setting("HideAuthenticationOptions"))
         Dim reopened = PageSession.Admin()
         Assert.Equal("33", reopened.Value("InactivityTimeout"))
         Assert.Equal("koi8-r", reopened.Value("CodePage"))
@@ -34,6 +36,7 @@ Public Class SaveTests
         Assert.Equal("192.0.2.20", reopened.Value("RADIUSServerIP"))
         Assert.Equal("secret phrase", reopened.Value("SelfDestructDefaultPassphrase"))
         Assert.Equal("6", reopened.Value("ScramblePadMinPinLength"))
+        Assert.Equal({"HideAuthenticationOptions$3", "HideAuthenticationOptions$5"}, reopened.Document.QuerySelectorAll("#HideAuthenticationOptions input[checked]").Select(Function(box) box.GetAttribute("name")).ToArray())
     End Sub
 
     <Fact>
