@@ -22,13 +22,17 @@ Public Class SaveTests
         page.Post("SaveButton", Changes("InactivityTimeout", "33", "CodePage", "koi8-r", "ForceSSL", "True", "RADIUSServerIP", "192.0.2.20",
                                         "APIAllowedIPRanges", "10.1.1.1" & vbCrLf & "10.1.1.2", "SelfDestructDefaultPassphrase", "secret phrase",
                                         "ScramblePadMinPinLength", "6", "ShowRecentActivityGridTo$3", "True",
-                                        "HideAuthenticationOptions$3", "on", "HideAuthenticationOptions$5", "on"))
+                                        "HideAuthenticationOptions$3", "on", "HideAuthenticationOptions$5", "on",
+                                        "SiteURL", "https://vault.example.test:8443", "NestedPasswordLists", "True"))
 
         Assert.Contains("SystemSettingsSaved('False');", page.Html)
         Assert.Equal("33", TestDatabase.Setting("InactivityTimeout"))
         Assert.Equal("10.1.1.1" & vbCr & "," & "10.1.1.2", TestDatabase.Setting("APIAllowedIPRanges"))
         Assert.Equal("True:True:True:True:True", TestDatabase.Setting("ShowRecentActivityGridTo"))
         Assert.Equal("3:5", TestDatabase.Setting("HideAuthenticationOptions"))
+        ' A new site address joins the browser extension's ignored sites; switching nested lists on turns LOD off.
+        Assert.Equal("vault.example.test", TestDatabase.Scalar("SELECT ""URL"" FROM ignoredurls WHERE ""SystemWide"" = 'True'"))
+        Assert.Equal(0L, TestDatabase.Scalar("SELECT count(*) FROM users WHERE ""LOD"""))
         Dim reopened = PageSession.Admin()
         Assert.Equal("33", reopened.Value("InactivityTimeout"))
         Assert.Equal("koi8-r", reopened.Value("CodePage"))
