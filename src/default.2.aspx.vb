@@ -406,11 +406,13 @@ Partial Class admin_systemsettings_default
 
             Option_Count = 0
 
-            ' A single stored option is selected and checked directly. Its value must match an
-            ' existing item, otherwise SelectedItem is Nothing.
+            ' A single stored option is selected and checked directly, when an item with its value
+            ' still exists.
             If strHideAuthenticationOptions.Count = 1 Then
-                Me.HideAuthenticationOptions.SelectedValue = strHideAuthenticationOptions(0)
-                Me.HideAuthenticationOptions.SelectedItem.Checked = True
+                If Me.HideAuthenticationOptions.FindItemByValue(strHideAuthenticationOptions(0).ToString) IsNot Nothing Then
+                    Me.HideAuthenticationOptions.SelectedValue = strHideAuthenticationOptions(0)
+                    Me.HideAuthenticationOptions.SelectedItem.Checked = True
+                End If
             Else
                 ' Setting SelectedValue moves the selection onto each listed item in turn, and
                 ' SelectedItem.Checked ticks it. Earlier ticks are kept, so every listed option

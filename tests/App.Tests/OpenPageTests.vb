@@ -69,6 +69,16 @@ Public Class OpenPageTests
     End Sub
 
     <Fact>
+    Public Sub AHiddenOptionThatNoItemHasIsLeftUnticked()
+        TestDatabase.Execute("UPDATE systemsettings SET ""HideAuthenticationOptions"" = '99'")
+
+        Dim page = PageSession.Admin()
+
+        Assert.Equal(200, CInt(page.Response.StatusCode))
+        Assert.Empty(page.Document.QuerySelectorAll("#HideAuthenticationOptions input[checked]"))
+    End Sub
+
+    <Fact>
     Public Sub TheSelectedTabParameterOpensTheSelfDestructTab()
         Dim page As New PageSession("admin", "admin123")
         page.Open("?SelectedTab=SelfDestruct")
