@@ -139,11 +139,13 @@ Partial Class admin_systemsettings_default
 
                 ' This sends straight to the SMTP server, not through the QueuedEmail table, so a
                 ' successful test does not show that queued mail is being delivered.
-                SmtpMail.Send(myMessage)
+                Try
+                    SmtpMail.Send(myMessage)
+                Finally
+                    myMessage.Dispose()
 
-                myMessage.Dispose()
-
-                SmtpMail.Dispose()
+                    SmtpMail.Dispose()
+                End Try
 
                 javaScript = "TestEmailSettings('Finished');"
                 System.Web.UI.ScriptManager.RegisterStartupScript(Me, Me.GetType(), "RunJavascript", javaScript.ToString(), True)
