@@ -117,8 +117,9 @@ Partial Public Class admin_systemsettings_default
             End If
 
             ' With anonymous access enabled in IIS, only the Manual AD options are left
-            ' selectable. These lookups use the original markup texts.
-            If Session("ADAnonymousEnabled") = True Then
+            ' selectable. These lookups use the original markup texts, so they are skipped
+            ' under forms-based authentication, where the items were relabelled above.
+            If Session("ADAnonymousEnabled") = True AndAlso Not (HttpContext.Current.Session("FormsBasedAuthentication") = True) Then
                 AuthenticationOption.Items.FindItemByText("Passthrough AD Authentication").Enabled = False
                 AuthenticationOption.Items.FindItemByText("Passthrough AD Authentication").ToolTip = "Anonymous Authentication for the site in IIS needs to be disabled in order to use this Authentication option."
                 AuthenticationOption.Items.FindItemByText("Google Authenticator").Enabled = False

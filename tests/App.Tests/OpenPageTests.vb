@@ -55,6 +55,16 @@ Public Class OpenPageTests
     End Sub
 
     <Fact>
+    Public Sub FormsBasedSignInOpensWithAnonymousAccess()
+        TestDatabase.Execute("UPDATE systemsettings SET ""FormsBasedAuthentication"" = 'True', ""ADAnonymousEnabled"" = 'True'")
+
+        Dim page = PageSession.Admin()
+
+        Assert.Equal(200, CInt(page.Response.StatusCode))
+        Assert.Null(page.Document.QuerySelector("#AuthenticationOption option[value='0']").GetAttribute("disabled"))
+    End Sub
+
+    <Fact>
     Public Sub AnonymousAccessLeavesOnlyTheManualOptions()
         TestDatabase.Execute("UPDATE systemsettings SET ""ADAnonymousEnabled"" = 'True', ""SystemWideAuthenticationOption"" = '0'")
 
