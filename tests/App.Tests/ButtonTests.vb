@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 
-''' <summary>Jobs 5, 6, 7, 8 and 15: the buttons that work on the page without saving it.</summary>
+''' <summary>The buttons that work on the page without saving it.</summary>
 Public Class ButtonTests
 
     Public Sub New()

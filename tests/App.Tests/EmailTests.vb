@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Job 4: the test email goes through the mail settings on the page to the SMTP stand-in.</summary>
+''' <summary>The test email goes through the mail settings on the page to the SMTP stand-in.</summary>
 Public Class EmailTests
 
     Public Sub New()

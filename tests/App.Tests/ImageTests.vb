@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Job 13: the three logos and the login background are uploaded, stored on Save, and restored.</summary>
+''' <summary>The three logos and the login background are uploaded, stored on Save, and restored.</summary>
 Public Class ImageTests
 
     Public Sub New()

@@ -1,4 +1,4 @@
-''' <summary>Jobs 1, 17, 19 and 20: what the page shows when it opens.</summary>
+''' <summary>What the page shows when it opens.</summary>
 Public Class OpenPageTests
 
     Public Sub New()

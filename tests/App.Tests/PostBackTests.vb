@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 9 to 12, and what they rest on in the Telerik stand-in: a combo box takes the posted choice and raises
+''' The postbacks that change other fields, and what they rest on in the Telerik stand-in: a combo box takes the posted choice and raises
 ''' SelectedIndexChanged, items added in code and the chosen tab survive the postback.
 ''' </summary>
 Public Class PostBackTests

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Jobs 2, 3, 14, 16 and 18: saving the settings, and what a save refuses.</summary>
+''' <summary>Saving the settings, and what a save refuses.</summary>
 Public Class SaveTests
 
     Public Sub New()
