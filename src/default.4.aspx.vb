@@ -310,7 +310,7 @@ Partial Class admin_systemsettings_default
                 ' Hour and minute values are joined with a colon. For example, "2" and "30" give
                 ' "2:30".
                 strArchiveTime = Archive_HourRadComboBox.SelectedValue & ":" & Archive_MinuteRadComboBox.SelectedValue
-                strSelfDestructImageName = GetSefDestructImageName()
+                strSelfDestructImageName = GetSelfDestructImageName()
                 strBlockedAuthenticationOptions = GetBlockedAuthenticationOptions()
 
                 ' Update the Database with Updated System Settings 

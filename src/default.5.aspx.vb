@@ -323,7 +323,7 @@ Partial Class admin_systemsettings_default
                                                                           Return policyErrors = SslPolicyErrors.None
                                                                       End Function
 
-            imageName = GetSefDestructImageName()
+            imageName = GetSelfDestructImageName()
 
             ' An empty URL falls back to the selfdestruct folder under the main site URL held in
             ' session.
@@ -386,7 +386,7 @@ Partial Class admin_systemsettings_default
         Return returnValue
     End Function
 
-    Public Function GetSefDestructImageName() As String
+    Public Function GetSelfDestructImageName() As String
         Dim iconArray As String()
         Dim retval As String = ""
         Dim iconItemIndex As Integer = 0
