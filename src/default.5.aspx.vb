@@ -253,28 +253,19 @@ Partial Class admin_systemsettings_default
     End Sub
 
     Protected Sub GenerateNewHostsKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewHostsKeyButton.Click
-        Dim newHostsKey As String = ""
-
-        newHostsKey = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
-        HostsAPIKey.Text = newHostsKey
+        HostsAPIKey.Text = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
 
         RadAjaxManager1.Alert("Please remember to click the Save button to save this change.")
     End Sub
 
     Protected Sub GenerateNewPGKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewPGKeyButton.Click
-        Dim pgApiKey As String = ""
-
-        pgApiKey = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
-        PasswordGeneratorAPIKey.Text = pgApiKey
+        PasswordGeneratorAPIKey.Text = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
 
         RadAjaxManager1.Alert("Please remember to click the Save button to save this change.")
     End Sub
 
     Private Sub GenerateNewReportingAPIKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewReportingAPIKeyButton.Click
-        Dim newReportingKey As String = ""
-
-        newReportingKey = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
-        ReportingAPIKey.Text = newReportingKey
+        ReportingAPIKey.Text = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
 
         RadAjaxManager1.Alert("Please remember to click the Save button to save this change.")
     End Sub
@@ -300,9 +291,7 @@ Partial Class admin_systemsettings_default
 
     Protected Sub GenerateNewSelfDestructKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewSelfDestructKeyButton.Click
         ' The key bytes are stored as a hex string, two characters per byte.
-        Dim key As Object = Passwordstate.Crypto.GenerateKey(31)
-        Dim hexkey As String = Passwordstate.Crypto.ToHexString(DirectCast(key, Byte()))
-        SelfDestructEncryptionKey.Text = hexkey
+        SelfDestructEncryptionKey.Text = Passwordstate.Crypto.ToHexString(Passwordstate.Crypto.GenerateKey(31))
     End Sub
 
     Public Function SendSystemSettingsToSelfDestructSite() As Boolean
