@@ -200,11 +200,10 @@ Partial Class admin_systemsettings_default
 
                 ' Join the Allowed IP Ranges into a comma separated list, skipping empty lines
                 If AllowedIPRanges.Text <> "" Then
-                    ' Browsers submit textarea line breaks as CR LF. Splitting on LF alone leaves
-                    ' a CR at the end of every line but the last, and a line holding only a CR is
-                    ' not treated as empty. A blank LF-only line is skipped, so "a\n\nb" joins to
-                    ' "a,b".
-                    For Each Line As String In AllowedIPRanges.Text.Split(ControlChars.Lf)
+                    ' Browsers submit textarea line breaks as CR LF, so lines are split on either
+                    ' character. The empty piece between a CR and its LF, like any blank line, is
+                    ' skipped, so "a\r\n\r\nb" joins to "a,b".
+                    For Each Line As String In AllowedIPRanges.Text.Split(ControlChars.Cr, ControlChars.Lf)
                         If Line <> "" Then
                             strAllowedIPRanges += Line + ","
                         End If
@@ -218,7 +217,7 @@ Partial Class admin_systemsettings_default
                 ' Join the API Allowed IP Ranges into a comma separated list, skipping empty lines
                 If APIAllowedIPRanges.Text <> "" Then
                     ' Same joining rules as the allowed IP ranges above.
-                    For Each Line As String In APIAllowedIPRanges.Text.Split(ControlChars.Lf)
+                    For Each Line As String In APIAllowedIPRanges.Text.Split(ControlChars.Cr, ControlChars.Lf)
                         If Line <> "" Then
                             strAPIAllowedIPRanges += Line + ","
                         End If
@@ -229,7 +228,7 @@ Partial Class admin_systemsettings_default
                 ' Join the Emergency Allowed IP Ranges into a comma separated list, skipping empty lines
                 If EmergencyAllowedIPRanges.Text <> "" Then
                     ' Same joining rules as the allowed IP ranges above.
-                    For Each Line As String In EmergencyAllowedIPRanges.Text.Split(ControlChars.Lf)
+                    For Each Line As String In EmergencyAllowedIPRanges.Text.Split(ControlChars.Cr, ControlChars.Lf)
                         If Line <> "" Then
                             strEmergencyAllowedIPRanges += Line + ","
                         End If
@@ -240,7 +239,7 @@ Partial Class admin_systemsettings_default
                 ' Join the XForwardedAddresses into a comma separated list, skipping empty lines
                 If XForwardedAddresses.Text <> "" Then
                     ' Same joining rules as the allowed IP ranges above.
-                    For Each Line As String In XForwardedAddresses.Text.Split(ControlChars.Lf)
+                    For Each Line As String In XForwardedAddresses.Text.Split(ControlChars.Cr, ControlChars.Lf)
                         If Line <> "" Then
                             strXForwardedAddresses += Line + ","
                         End If

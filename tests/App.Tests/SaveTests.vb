@@ -27,7 +27,7 @@ Public Class SaveTests
 
         Assert.Contains("SystemSettingsSaved('False');", page.Html)
         Assert.Equal("33", TestDatabase.Setting("InactivityTimeout"))
-        Assert.Equal("10.1.1.1" & vbCr & "," & "10.1.1.2", TestDatabase.Setting("APIAllowedIPRanges"))
+        Assert.Equal("10.1.1.1,10.1.1.2", TestDatabase.Setting("APIAllowedIPRanges"))
         Assert.Equal("True:True:True:True:True", TestDatabase.Setting("ShowRecentActivityGridTo"))
         Assert.Equal("3:5", TestDatabase.Setting("HideAuthenticationOptions"))
         ' A new site address joins the browser extension's ignored sites; switching nested lists on turns LOD off.
