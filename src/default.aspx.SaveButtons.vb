@@ -36,14 +36,14 @@ Partial Class admin_systemsettings_default
         Dim CurrentlyOkayToProceed As Boolean = True
         ' Matching is on the item's display text, not its value, so renaming an item in the markup
         ' silently disables the check.
-        If AuthenticationOption.SelectedItem.Text = "Manual AD and AuthAnvil Authentication" Or AuthenticationOption.SelectedItem.Text = "AuthAnvil Authentication" Then
+        If AuthenticationOption.SelectedItem.Text = "Manual AD and AuthAnvil Authentication" Or AuthenticationOption.SelectedItem.Text = "AuthAnvil Authentication" Or AuthenticationOption.SelectedItem.Text = "Forms and AuthAnvil Authentication" Then
             ' Only a fully empty value fails; whitespace passes.
             If AuthAnvilURL.Text = "" Then
                 CurrentlyOkayToProceed = False
                 RadAjaxManager1.Alert("Please ensure your AuthAnvil Server Settings are specified correctly on the Authentication Options tab before continuing.")
             End If
         End If
-        If AuthenticationOption.SelectedItem.Text = "Manual AD and Duo Authentication" Or AuthenticationOption.SelectedItem.Text = "Duo Authentication" Then
+        If AuthenticationOption.SelectedItem.Text = "Manual AD and Duo Authentication" Or AuthenticationOption.SelectedItem.Text = "Duo Authentication" Or AuthenticationOption.SelectedItem.Text = "Forms and Duo Authentication" Then
             If DuoAPIHostName.Text = "" Then
                 CurrentlyOkayToProceed = False
                 RadAjaxManager1.Alert("Please ensure your DUO API Settings are specified correctly on the Authentication Options tab before continuing.")
@@ -51,19 +51,19 @@ Partial Class admin_systemsettings_default
         End If
         ' The denied-IP option is checked separately because it can require the same server
         ' settings as the main option.
-        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and AuthAnvil Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "AuthAnvil Authentication" Then
+        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and AuthAnvil Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "AuthAnvil Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "Forms and AuthAnvil Authentication" Then
             If AuthAnvilURL.Text = "" Then
                 CurrentlyOkayToProceed = False
                 RadAjaxManager1.Alert("Please ensure your AuthAnvil Server Settings are specified correctly on the Authentication Options tab before continuing.")
             End If
         End If
-        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and Duo Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "Duo Authentication" Then
+        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and Duo Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "Duo Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "Forms and Duo Authentication" Then
             If DuoAPIHostName.Text = "" Then
                 CurrentlyOkayToProceed = False
                 RadAjaxManager1.Alert("Please ensure your DUO API Settings are specified correctly on the Authentication Options tab before continuing.")
             End If
         End If
-        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and RADIUS Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "RADIUS Authentication" Then
+        If DeniedIPAuthOption.SelectedItem.Text = "Manual AD and RADIUS Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "RADIUS Authentication" Or DeniedIPAuthOption.SelectedItem.Text = "Forms and RADIUS Authentication" Then
             If RADIUSServerIP.Text = "" Then
                 CurrentlyOkayToProceed = False
                 RadAjaxManager1.Alert("Please ensure your RADIUS Settings are specified correctly on the Authentication Options tab before continuing.")

@@ -72,6 +72,13 @@ Public Class SaveTests
         Next
         Assert.Equal("20", TestDatabase.Setting("InactivityTimeout"))
 
+        ' Under forms-based sign-in the same option is labelled "Forms and RADIUS Authentication".
+        TestDatabase.Execute("UPDATE systemsettings SET ""FormsBasedAuthentication"" = 'True'")
+        Dim forms = PageSession.Admin()
+        forms.Post("SaveButton", Changes("DeniedIPAuthOption", "21", "InactivityTimeout", "99"))
+        Assert.Contains(forms.Alerts(), Function(alert) alert.Contains("RADIUS Settings"))
+        Assert.Equal("20", TestDatabase.Setting("InactivityTimeout"))
+
         Dim longPolicy = PageSession.Admin()
         longPolicy.Post("SaveButton", Changes("RadEditor1", New String("x"c, 5001), "InactivityTimeout", "99"))
         Assert.Equal(302, CInt(longPolicy.Response.StatusCode))
